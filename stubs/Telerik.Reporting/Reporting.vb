@@ -73,7 +73,7 @@ Namespace Telerik.Reporting
         Public ReadOnly Property UI As New ParameterUI()
     End Class
 
-    Public Class Report
+    Partial Public Class Report
         Implements Global.System.ComponentModel.ISupportInitialize
 
         Public Property DataSource As Object
