@@ -1,17 +1,12 @@
 ''' <summary>Each report's constructor fills its DataSets from the database (C1).</summary>
 Public Class FillTests
 
-    Private Shared Function Parameter(report As Telerik.Reporting.Report, name As String) As Telerik.Reporting.ReportParameter
-        Return report.ReportParameters.Single(Function(p) p.Name = name)
-    End Function
-
     <Fact>
     Public Sub CascadeDemoFillsItsThreeTables()
         SampleDatabase.Create()
         Dim report As New CascadeDemo()
 
-        Assert.Equal(Rows("SELECT sp.CountryRegionCode, sp.StateProvinceCode, a.City FROM Address a JOIN StateProvince sp ON sp.StateProvinceID = a.StateProvinceID"),
-                     Rows(report.DataSource))
+        Assert.Equal(Rows(PlaceRows), Rows(report.DataSource))
         Assert.Equal(Rows("SELECT Name, CountryRegionCode FROM CountryRegion"),
                      Rows(Parameter(report, "CountryRegionParam").UI.AvailableValues.DataSource))
         Assert.Equal(Rows("SELECT StateProvinceCode, Name, CountryRegionCode FROM StateProvince"),
@@ -22,11 +17,9 @@ Public Class FillTests
     Public Sub DataSourceMultiValueParameterFillsItsTwoTables()
         SampleDatabase.Create()
         Dim report As New DataSourceMultiValueParameter()
-        Const vendors As String = " FROM Vendor v JOIN Address a ON a.AddressID = v.AddressID JOIN StateProvince sp ON sp.StateProvinceID = a.StateProvinceID"
 
-        Assert.Equal(Rows("SELECT v.Name, sp.StateProvinceCode, a.City, a.AddressLine1, a.PostalCode" & vendors),
-                     Rows(report.DataSource))
-        Assert.Equal(Rows("SELECT DISTINCT sp.StateProvinceCode" & vendors),
+        Assert.Equal(Rows(VendorRows), Rows(report.DataSource))
+        Assert.Equal(Rows("SELECT DISTINCT sp.StateProvinceCode" & VendorsJoin),
                      Rows(Parameter(report, "StateSelect").UI.AvailableValues.DataSource))
     End Sub
 

@@ -4,9 +4,6 @@
 ''' </summary>
 Public Class ReportTests
 
-    Private Const VendorRows As String = "SELECT v.Name, sp.StateProvinceCode, a.City, a.AddressLine1, a.PostalCode FROM Vendor v " &
-        "JOIN Address a ON a.AddressID = v.AddressID JOIN StateProvince sp ON sp.StateProvinceID = a.StateProvinceID"
-
     Public Sub New()
         SampleDatabase.Create()
     End Sub
@@ -36,10 +33,6 @@ Public Class ReportTests
         Return rows.OrderBy(Function(row) row.Split("|"c)(1), StringComparer.Ordinal).ToList()
     End Function
 
-    Private Shared Function Parameter(report As Telerik.Reporting.Report, name As String) As Telerik.Reporting.ReportParameter
-        Return report.ReportParameters.Single(Function(p) p.Name = name)
-    End Function
-
     <Fact>
     Public Sub SingleParameterUIListsTheVendorsOfTheTypedState()
         Dim report As New SingleParameterUI()
@@ -63,7 +56,7 @@ Public Class ReportTests
         Dim report As New DataSourceMultiValueParameter()
         Dim stateSelect As Telerik.Reporting.ReportParameter = Parameter(report, "StateSelect")
 
-        Dim states As List(Of String) = Rows("SELECT DISTINCT sp.StateProvinceCode" & VendorRows.Substring(VendorRows.IndexOf(" FROM ")))
+        Dim states As List(Of String) = Rows("SELECT DISTINCT sp.StateProvinceCode" & VendorsJoin)
         Assert.Equal(states.Select(Function(state) state & "|" & state), Offered(report, stateSelect))
 
         Dim picked As String() = {states.First(), states.Last()}
@@ -88,8 +81,7 @@ Public Class ReportTests
         Assert.Equal(ByLabel(usStates), Offered(report, stateParam))
 
         stateParam.Value = "AZ"
-        Dim places As List(Of String) = Rows("SELECT sp.CountryRegionCode, sp.StateProvinceCode, a.City FROM Address a " &
-            "JOIN StateProvince sp ON sp.StateProvinceID = a.StateProvinceID").Where(Function(row) row.StartsWith("US|AZ|")).ToList()
+        Dim places As List(Of String) = Rows(PlaceRows).Where(Function(row) row.StartsWith("US|AZ|")).ToList()
         Assert.True(places.Select(Function(row) row.Split("|"c)(2)).Distinct().Count() > 1, "the sample's AZ has several cities")
         Assert.Equal(places, Listed(report))
     End Sub

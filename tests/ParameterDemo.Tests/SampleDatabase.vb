@@ -3,12 +3,22 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Builds the sample database from src/AdventureWorks.sql in the test's working folder, and reads it
-''' back for the tests' expectations.
+''' Builds the sample database from src/AdventureWorks.sql in the test's working folder, reads it back
+''' for the tests' expectations, and finds a report's parameter by name.
 ''' </summary>
 Friend Module SampleDatabase
 
     Private Const FileName As String = "AdventureWorks.db"
+
+    Friend Const VendorsJoin As String = " FROM Vendor v JOIN Address a ON a.AddressID = v.AddressID " &
+        "JOIN StateProvince sp ON sp.StateProvinceID = a.StateProvinceID"
+
+    ''' <summary>Every vendor with its address, in the columns of AdventureWorksDataSetTable.</summary>
+    Friend Const VendorRows As String = "SELECT v.Name, sp.StateProvinceCode, a.City, a.AddressLine1, a.PostalCode" & VendorsJoin
+
+    ''' <summary>Every address's place, in the columns of regionCascadeTable.</summary>
+    Friend Const PlaceRows As String = "SELECT sp.CountryRegionCode, sp.StateProvinceCode, a.City FROM Address a " &
+        "JOIN StateProvince sp ON sp.StateProvinceID = a.StateProvinceID"
 
     Friend Sub Create()
         Remove()
@@ -51,5 +61,9 @@ Friend Module SampleDatabase
             Select(Function(row) String.Join("|", row.ItemArray)).ToList()
         result.Sort(StringComparer.Ordinal)
         Return result
+    End Function
+
+    Friend Function Parameter(report As Telerik.Reporting.Report, name As String) As Telerik.Reporting.ReportParameter
+        Return report.ReportParameters.Single(Function(p) p.Name = name)
     End Function
 End Module
