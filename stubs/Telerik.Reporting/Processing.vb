@@ -70,13 +70,13 @@ Namespace Telerik.Reporting
             If expression.StartsWith("=Trim(") AndAlso expression.EndsWith(")") Then
                 Return Trim(Convert.ToString(Me.Evaluate(expression.Substring(6, expression.Length - 7), row)))
             End If
-            Dim body As String = If(expression.StartsWith("="), expression.Substring(1), expression)
-            If body.StartsWith("Fields.") Then
-                Dim value As Object = row(body.Substring("Fields.".Length))
+            Dim field As String = If(expression.StartsWith("="), expression.Substring(1), expression)
+            If field.StartsWith("Fields.") Then
+                Dim value As Object = row(field.Substring("Fields.".Length))
                 Return If(TypeOf value Is DBNull, Nothing, value)
             End If
-            If body.StartsWith("Parameters.") Then
-                Dim name As String = body.Substring("Parameters.".Length)
+            If expression.StartsWith("=Parameters.") Then
+                Dim name As String = expression.Substring("=Parameters.".Length)
                 Return Me.ReportParameters.Single(Function(parameter) parameter.Name = name).Value
             End If
             If expression.StartsWith("=") Then
