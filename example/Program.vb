@@ -11,7 +11,7 @@ Module Program
             Console.Error.WriteLine("usage: dotnet run --project example -- <ReportClass> [Param=Value[,Value...] ...]")
             Return 2
         End If
-        ' A failed fill is only written to debug output: show it.
+        ' A failed fill is only written to trace output: show it.
         Trace.Listeners.Add(New ConsoleTraceListener(useErrorStream:=True))
         Dim report As Telerik.Reporting.Report = CType(Activator.CreateInstance(reportType), Telerik.Reporting.Report)
 

@@ -8,14 +8,14 @@ Partial Public Class DataSourceMultiValueParameter
             Me.AdventureWorksDataSetTableAdapter1.Fill(Me.AdventureWorksDataSet.AdventureWorksDataSetTable)
 
         Catch ex As Exception
-            Debug.WriteLine(ex.Message)
+            Trace.WriteLine(ex.Message)
         End Try
 
         Try
             ' This table supplies the StateSelect parameter's list of states.
             AdventureWorksStatesTableAdapter1.Fill(Me.AdventureWorksStates.AdventureWorksStatesTable)
         Catch ex As Exception
-            Debug.WriteLine(ex.Message)
+            Trace.WriteLine(ex.Message)
         End Try
 
     End Sub

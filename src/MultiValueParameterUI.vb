@@ -44,21 +44,21 @@ Public Class MultiValueParameterUI
         MyBase.New()
         InitializeComponent()
         ' Runs after InitializeComponent, which creates the adapters. A failed fill only reaches
-        ' debug output, and the report still builds.
+        ' trace output (by default the debug output), and the report still builds.
         Try
             Me.AdventureWorksDataSetTableAdapter1.Fill(Me.AdventureWorksDataSet.AdventureWorksDataSetTable)
         Catch ex As Exception
-            Debug.WriteLine(ex.Message)
+            Trace.WriteLine(ex.Message)
         End Try
         Try
             Me.AdventureWorksDataSetTableAdapter1.Fill(Me.AdventureWorksDataSet.AdventureWorksDataSetTable)
         Catch ex As Exception
-            Debug.WriteLine(ex.Message)
+            Trace.WriteLine(ex.Message)
         End Try
         Try
             Me.AdventureWorksStatesTableAdapter1.Fill(Me.AdventureWorksStates.AdventureWorksStatesTable)
         Catch ex As Exception
-            Debug.WriteLine(ex.Message)
+            Trace.WriteLine(ex.Message)
         End Try
     End Sub
 
