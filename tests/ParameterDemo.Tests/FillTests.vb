@@ -1,4 +1,4 @@
-''' <summary>Each report's constructor fills its DataSets from the database (C1).</summary>
+''' <summary>Each report's constructor fills its DataSets from the database.</summary>
 Public Class FillTests
 
     <Fact>
